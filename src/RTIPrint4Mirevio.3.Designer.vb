@@ -1,0 +1,4 @@
+Partial Public Class RTIPrint4Mirevio
+    Inherits DevExpress.XtraReports.UI.XtraReport
+
+End Class
