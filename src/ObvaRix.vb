@@ -111,6 +111,7 @@ Public Class ObvaRix : Implements ITIPrint
             retStr = GetTInDetails4PrintNew(Con, ht, "BillHeaderTotal")
 
             Stage = "2.1"
+            ht = New Hashtable
             ht.Add("gDate", Print_TransactionDate)
             ht.Add("gNumber", Print_TransactionNumber)
             ht.Add("gSeries", Print_TransactionSeries)
@@ -377,12 +378,12 @@ Public Class ObvaRix : Implements ITIPrint
             End If
 
 
-            Dim Path As String = HttpContext.Current.Server.MapPath("\shopaid\ZalterixPrintRTF\TIPrint1.txt")
-            Dim Path01 As String = HttpContext.Current.Server.MapPath("\shopaid\ZalterixPrintRTF\TIPrint2.txt")
-            Dim Path02 As String = HttpContext.Current.Server.MapPath("\shopaid\ZalterixPrintRTF\TIPrint3.txt")
-            Dim Path03 As String = HttpContext.Current.Server.MapPath("\shopaid\ZalterixPrintRTF\TIPrint4.txt")
-            Dim Path04 As String = HttpContext.Current.Server.MapPath("\shopaid\ZalterixPrintRTF\TIPrint5.txt")
-            Dim Path05 As String = HttpContext.Current.Server.MapPath("\shopaid\ZalterixPrintRTF\TIPrint6.txt")
+            Dim Path As String = HttpContext.Current.Server.MapPath("/shopaid/ZalterixPrintRTF/TIPrint1.txt")
+            Dim Path01 As String = HttpContext.Current.Server.MapPath("/shopaid/ZalterixPrintRTF/TIPrint2.txt")
+            Dim Path02 As String = HttpContext.Current.Server.MapPath("/shopaid/ZalterixPrintRTF/TIPrint3.txt")
+            Dim Path03 As String = HttpContext.Current.Server.MapPath("/shopaid/ZalterixPrintRTF/TIPrint4.txt")
+            Dim Path04 As String = HttpContext.Current.Server.MapPath("/shopaid/ZalterixPrintRTF/TIPrint5.txt")
+            Dim Path05 As String = HttpContext.Current.Server.MapPath("/shopaid/ZalterixPrintRTF/TIPrint6.txt")
 
 
             ' Each of the six text blocks is optional. A missing file leaves its cell blank

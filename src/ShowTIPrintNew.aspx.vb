@@ -42,17 +42,6 @@ Partial Public Class ShowTIPrintNew
             End If
             ErrChk = "4"
         End If
-        If Not IsPostBack Then
-            ViewState("PrintFormat") = "ObvaRix"
-            ViewState("TransactionDate") = "2015-12-28 00:00:00.000"
-            ViewState("TransactionNumber") = "33"
-            ViewState("StoreCode") = "16"
-            ViewState("TransactionSeries") = "NDTI"
-            ViewState("FromStoreCode") = "1"
-            ViewState("Mode") = 0
-            ViewState("Type") = "TransferIn Copy"
-            ViewState("FilePath") = Server.MapPath("")
-        End If
         Try
             Con = CType(Fennoren.Web.Help.Helper.GetConnection(), System.Data.Common.DbConnection)
             If Con.State <> ConnectionState.Open Then
