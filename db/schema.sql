@@ -18,7 +18,7 @@ CREATE TABLE IF NOT EXISTS store (
 );
 
 CREATE TABLE IF NOT EXISTS store_option (
-    store_code integer NOT NULL REFERENCES store,
+    store_code integer NOT NULL,
     param_key text NOT NULL,
     option_value text,
     PRIMARY KEY (store_code, param_key)
@@ -29,8 +29,8 @@ CREATE TABLE IF NOT EXISTS transfer_in (
     transaction_date timestamp NOT NULL,
     transaction_number integer NOT NULL,
     transaction_series text NOT NULL,
-    store_code integer NOT NULL REFERENCES store,
-    from_store_code integer NOT NULL REFERENCES store,
+    store_code integer NOT NULL,
+    from_store_code integer NOT NULL,
     grn_series text NOT NULL,
     transport_name text,
     lr_number text,
@@ -69,8 +69,7 @@ CREATE TABLE IF NOT EXISTS transfer_in_line (
     mrp numeric NOT NULL,
     accessable_value numeric NOT NULL,
     cenvat numeric,
-    PRIMARY KEY (transaction_date, transaction_number, transaction_series, store_code, from_store_code, line_number),
-    FOREIGN KEY (transaction_date, transaction_number, transaction_series, store_code, from_store_code) REFERENCES transfer_in
+    PRIMARY KEY (transaction_date, transaction_number, transaction_series, store_code, from_store_code, line_number)
 );
 
 -- The store as <StoreDetails><Store .../></StoreDetails>, every attribute present (empty for
