@@ -1106,6 +1106,10 @@ Public Class ObvaRix : Implements ITIPrint
 
         Catch ex As Exception
             Throw ex
+        Finally
+            If Con IsNot Nothing Then
+                Con.Close()
+            End If
         End Try
 
 

@@ -55,6 +55,11 @@ Public Class TransferIn
                 Insert(con, "transfer_in_line", productLine, keys)
             Next
         End Using
+        Return Post()
+    End Function
+
+    ''' <summary>Posts the transfer-in's keys to the page, as saved by the last Print.</summary>
+    Public Function Post() As Report
         Dim form As New Dictionary(Of String, String) From {{"PrintFormat", PrintFormat}, {"TransactionDate", "2016-01-15"}, _
             {"TransactionNumber", StoreCode.ToString()}, {"StoreCode", StoreCode.ToString()}, {"TransactionSeries", "TI"}, _
             {"FromStoreCode", FromStoreCode.ToString()}}

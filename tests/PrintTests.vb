@@ -135,6 +135,19 @@ Public Class PrintTests
     End Sub
 
     <Fact>
+    Public Sub ClosesItsConnectionAfterEachPrint()
+        Dim t As New TransferIn(2091, 2092)
+        t.Line("SH1", "FS", "40", 1, 100D)
+        t.Print()
+
+        For i As Integer = 1 To 100
+            t.Post()
+        Next
+
+        Assert.Equal("GRN/2091", t.Post().Text("CellInvoiceNumber"))
+    End Sub
+
+    <Fact>
     Public Sub FailsForAnUnknownPrintFormat()
         Dim t As New TransferIn(2071, 2072)
         t.PrintFormat = "NoSuchFormat"
