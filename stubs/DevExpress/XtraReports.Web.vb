@@ -20,6 +20,7 @@ Namespace DevExpress.XtraReports.Web
             If Report Is Nothing Then
                 Return
             End If
+            ' Without a DataTable the detail band prints once, unbound.
             Dim rows As IEnumerable = New DataRow() {Nothing}
             If TypeOf Report.DataSource Is DataTable Then
                 rows = CType(Report.DataSource, DataTable).Rows
