@@ -12,7 +12,6 @@ Public Class TransferIn
 
     Public ReadOnly StoreCode As Integer
     Public ReadOnly FromStoreCode As Integer
-    Public PricePrecision As String = "2"
     Public PrintFormat As String = "ObvaRix"
     Public Store As New Dictionary(Of String, Object) From {{"store_brand_name", "Receiving Store"}, {"address1", "1 Main Road"}}
     Public FromStore As New Dictionary(Of String, Object) From {{"store_brand_name", "Sending Store"}, {"address1", "9 Mill Road"}}
@@ -47,7 +46,7 @@ Public Class TransferIn
             If FromStore IsNot Nothing Then
                 Insert(con, "store", FromStore, {{"store_code", FromStoreCode}})
             End If
-            Insert(con, "store_option", New Dictionary(Of String, Object), {{"store_code", StoreCode}, {"param_key", "PricePrecision"}, {"option_value", PricePrecision}})
+            Insert(con, "store_option", New Dictionary(Of String, Object), {{"store_code", StoreCode}, {"param_key", "PricePrecision"}, {"option_value", "2"}})
             Dim keys(,) As Object = {{"transaction_date", New Date(2016, 1, 15)}, {"transaction_number", StoreCode}, {"transaction_series", "TI"}, _
                                      {"store_code", StoreCode}, {"from_store_code", FromStoreCode}}
             Insert(con, "transfer_in", Bill, keys)
