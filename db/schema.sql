@@ -89,15 +89,15 @@ LANGUAGE sql STABLE AS $$
         'No store found for store code ' || p_store_code)
 $$;
 
--- The transfer-in as <BillInfo>: for p_mode 'Header' one <BillHeader> a product line, else the
--- bill's one <BillHeaderTotal>. NULL when there is no such transfer-in.
+-- The transfer-in as <BillInfo>: for p_mode 'Header' one <BillHeader> a product line (no Abate
+-- when the bill has none), else the bill's one <BillHeaderTotal>. NULL when there is no such transfer-in.
 CREATE OR REPLACE FUNCTION ssp_GetTInDetails4PrintNew(p_date timestamp, p_number integer, p_series text,
     p_store_code integer, p_from_store_code integer, p_mode text) RETURNS text
 LANGUAGE sql STABLE AS $$
     SELECT xmlelement(name "BillInfo", CASE WHEN p_mode = 'Header' THEN
         (SELECT xmlagg(xmlelement(name "BillHeader", xmlattributes(
             l.accessable_value AS "AccessableValue", coalesce(l.cenvat::text, '') AS "CenVAT",
-            coalesce(t.abate::text, '') AS "Abate", coalesce(t.hcenvat::text, '') AS "HCenvat")) ORDER BY l.line_number)
+            t.abate AS "Abate", coalesce(t.hcenvat::text, '') AS "HCenvat")) ORDER BY l.line_number)
          FROM transfer_in_line l
          WHERE (l.transaction_date, l.transaction_number, l.transaction_series, l.store_code, l.from_store_code)
              = (t.transaction_date, t.transaction_number, t.transaction_series, t.store_code, t.from_store_code))

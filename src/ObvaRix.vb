@@ -544,21 +544,23 @@ Public Class ObvaRix : Implements ITIPrint
                 AccessableValue += rwData("AccessableValue")
             Next
 
-            ' The excise amount printed below is this sum over the rows. The CenVAT attribute on
-            ' the bill header only decides whether it is shown.
+            ' The excise amount printed below is this sum over the rows; an empty CenVAT adds
+            ' nothing. The CenVAT attribute on the bill header only decides whether it is shown.
             For Each rwData1 In sDs.Tables(0).Rows
-                vatTotal += rwData1("CenVAT")
+                If Not rwData1("CenVAT") = "" Then
+                    vatTotal += rwData1("CenVAT")
+                End If
             Next
 
             If Not BillInfoBillHeadernode.Attributes.GetNamedItem("Abate") Is Nothing Or _
             Not BillInfoBillHeadernode.Attributes.GetNamedItem("AccessableValue") Is Nothing Then
 
 
-                If Not BillInfoBillHeadernode.Attributes("Abate").Value = "" Or _
-                     Not BillInfoBillHeadernode.Attributes("AccessableValue").Value = "" Then
-                    ' The label shows the Abate percentage from the header, next to the summed
-                    ' assessable value.
-                    rTIPrint.CellAccessableValue.Text = "Value (" & BillInfoBillHeadernode.Attributes("Abate").Value & "% On MRP) - RS. " & Format(AccessableValue, PriceFormatFnc)
+                If Not BillInfoBillHeadernode.Attributes("Abate")?.Value = "" Or _
+                     Not BillInfoBillHeadernode.Attributes("AccessableValue")?.Value = "" Then
+                    ' The label shows the Abate percentage from the header (blank when it has
+                    ' none), next to the summed assessable value.
+                    rTIPrint.CellAccessableValue.Text = "Value (" & BillInfoBillHeadernode.Attributes("Abate")?.Value & "% On MRP) - RS. " & Format(AccessableValue, PriceFormatFnc)
                 End If
             End If
 
@@ -578,13 +580,11 @@ Public Class ObvaRix : Implements ITIPrint
             End If
 
             ' Subtotal 2 adds the summed excise to subtotal 1 only when the header carries a
-            ' non-empty CenVAT. For example, 8500 + 1020 = 9520.
-            If Not BillInfoBillHeadernode.Attributes.GetNamedItem("CenVAT") Is Nothing Then
-                If Not BillInfoBillHeadernode.Attributes.GetNamedItem("CenVAT").Value = "" Then
-                    rTIPrint.CellSubTotal2.Text = Format(CDbl(ProductTotalValue + vatTotal), PriceFormatFnc)
-                    NetAmount = Format(CDbl(ProductTotalValue + vatTotal), PriceFormatFnc)
+            ' non-empty CenVAT; otherwise it is subtotal 1. For example, 8500 + 1020 = 9520.
+            If Not BillInfoBillHeadernode.Attributes("CenVAT")?.Value = "" Then
+                rTIPrint.CellSubTotal2.Text = Format(CDbl(ProductTotalValue + vatTotal), PriceFormatFnc)
+                NetAmount = Format(CDbl(ProductTotalValue + vatTotal), PriceFormatFnc)
 
-                End If
             Else
 
                 rTIPrint.CellSubTotal2.Text = Format(CDbl(ProductTotalValue), PriceFormatFnc)

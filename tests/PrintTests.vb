@@ -116,6 +116,27 @@ Public Class PrintTests
         Assert.Equal(words, report.Text("lblAmtInWords"))
     End Sub
 
+    <Theory>
+    <InlineData(2101, Nothing, 600, "Value (% On MRP) - RS. 5000.00", "1200.00", "9700.00", "10176.00")>
+    <InlineData(2103, 40, Nothing, "Value (40% On MRP) - RS. 5000.00", "", "8500.00", "8976.00")>
+    Public Sub TotalsABillWithoutAbateOrCenVAT(ByVal code As Integer, ByVal abate As Object, ByVal cenvat As Object, ByVal accessableValue As String,
+                                               ByVal excise As String, ByVal subTotal2 As String, ByVal subTotal3 As String)
+        Dim t As New TransferIn(code, code + 1)
+        t.Bill("ttl_mrp_value") = 10000D
+        t.Bill("discount_amount") = 1500D
+        t.Bill("ttl_tngst_amount") = 476D
+        t.Bill("abate") = abate
+        t.Line("SH1", "FS", "40", 1, 100D, 3000D).Line("SH2", "FS", "40", 1, 100D, 2000D)
+        For Each productLine In t.Lines
+            productLine("cenvat") = cenvat
+        Next
+
+        Dim report As Report = t.Print()
+
+        Assert.Equal(accessableValue, report.Text("CellAccessableValue"))
+        Assert.Equal({excise, subTotal2, subTotal3}, {report.Text("CellEDutyAmt"), report.Text("CellSubTotal2"), report.Text("CellSubTotal3")})
+    End Sub
+
     <Fact>
     Public Sub PrintsATextBlockFilePresentAndLeavesAMissingOneBlank()
         Dim folder As String = IO.Path.Combine(TransferIn.SiteDir, "shopaid", "ZalterixPrintRTF")
