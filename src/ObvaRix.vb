@@ -150,10 +150,12 @@ Public Class ObvaRix : Implements ITIPrint
 
 
             ' Same rule for the totals XML: the BillHeaderTotal lookup needs a <BillInfo>
-            ' document.
+            ' document. Any other text is raised as an error, as for the store below.
             If retStr.Contains("<BillInfo>") Then
                 xmlStr = New XmlDocument
                 xmlStr.LoadXml(retStr)
+            Else
+                Throw New ApplicationException(retStr & "-ssp_GetTInDetails4PrintNew")
             End If
             Dim BillInfoBillHeaderTotalnode As XmlNode = xmlStr.DocumentElement.SelectSingleNode("//BillInfo/BillHeaderTotal")
 
@@ -394,6 +396,7 @@ Public Class ObvaRix : Implements ITIPrint
             Else
                 xr = File.OpenText(Path)
                 rTIPrint.CellTIPrint1.Text = xr.ReadToEnd()
+                xr.Close()
             End If
 
             If Not File.Exists(Path01) Then
@@ -401,6 +404,7 @@ Public Class ObvaRix : Implements ITIPrint
             Else
                 xr = File.OpenText(Path01)
                 rTIPrint.CellTIPrint2.Text = xr.ReadToEnd()
+                xr.Close()
             End If
 
             If Not File.Exists(Path02) Then
@@ -408,6 +412,7 @@ Public Class ObvaRix : Implements ITIPrint
             Else
                 xr = File.OpenText(Path02)
                 rTIPrint.CellTIPrint3.Text = xr.ReadToEnd()
+                xr.Close()
             End If
 
             If Not File.Exists(Path03) Then
@@ -415,6 +420,7 @@ Public Class ObvaRix : Implements ITIPrint
             Else
                 xr = File.OpenText(Path03)
                 rTIPrint.CellTIPrint4.Text = xr.ReadToEnd()
+                xr.Close()
             End If
 
             If Not File.Exists(Path04) Then
@@ -422,6 +428,7 @@ Public Class ObvaRix : Implements ITIPrint
             Else
                 xr = File.OpenText(Path04)
                 rTIPrint.CellTIPrint5.Text = xr.ReadToEnd()
+                xr.Close()
             End If
 
             If Not File.Exists(Path05) Then
@@ -429,6 +436,7 @@ Public Class ObvaRix : Implements ITIPrint
             Else
                 xr = File.OpenText(Path05)
                 rTIPrint.CellTIPrint6.Text = xr.ReadToEnd()
+                xr.Close()
             End If
 
             Stage = "BillSeries"
@@ -671,7 +679,7 @@ Public Class ObvaRix : Implements ITIPrint
 
                 ' Products are grouped by alternate code plus style. Only header rows carry these
                 ' two values; MRP rows leave them null, so this filter can match only header rows.
-                HeaderRow1 = dtTIDetail.Select("AlternateProductCodes='" & rwData2("AlternateProductCodes") & "' AND Style='" & rwData2("GarmentTypeDesc") & "'")
+                HeaderRow1 = dtTIDetail.Select("AlternateProductCodes='" & rwData2("AlternateProductCodes").ToString().Replace("'", "''") & "' AND Style='" & rwData2("GarmentTypeDesc").ToString().Replace("'", "''") & "'")
                 If HeaderRow1.Length > 0 Then
 
                     ' The row pair is always added together (header row, then MRP row), and
