@@ -1,4 +1,0 @@
-Partial Public Class RTIPrint4Mirevio
-    Inherits DevExpress.XtraReports.UI.XtraReport
-
-End Class
