@@ -31,12 +31,12 @@ Public Class ObvaRix : Implements ITIPrint
     Function CreatePrint() As Object Implements ITIPrint.CreatePrint
         Dim Stage As String = "1"
         Dim xr As IO.StreamReader
-        Dim sDs As DataSet
-        Dim retStr As String
-        Dim xmlStr As XmlDocument
-        Dim ds As DataSet
+        Dim headerDs As DataSet
+        Dim totalStr As String
+        Dim totalDoc As XmlDocument
+        Dim productDs As DataSet
         Dim headerStr As String
-        Dim xmlLS As XmlDocument
+        Dim headerDoc As XmlDocument
         Dim ht As Hashtable
         Dim PriceFormatFnc As String
         Dim PricePrecision As String
@@ -66,13 +66,13 @@ Public Class ObvaRix : Implements ITIPrint
         Dim AccessableValue As Double
         Dim HeaderRow1 As DataRow()
         Dim searchIndex As Integer
-        Dim Size2 As String
-        Dim HeaderSize1() As String
-        Dim ColVal2_inner As String
-        Dim HeaderSize2() As String
-        Dim Size2_inner As String
-        Dim Size4_inner As String
-        Dim Innr4 As Integer
+        Dim headerCell As String
+        Dim headerSlots() As String
+        Dim mrpCell As String
+        Dim mrpSlots() As String
+        Dim headerRightSlot As String
+        Dim mrpRightSlot As String
+        Dim rowIndex As Integer
         Try
 
 
@@ -108,7 +108,7 @@ Public Class ObvaRix : Implements ITIPrint
             ht.Add("SCode", Me.Print_StoreCode)
             ht.Add("FromStore", Print_FromStoreCode)
             ht.Add("Mode", "BillHeaderTotal")
-            retStr = GetTInDetails4PrintNew(Con, ht, "BillHeaderTotal")
+            totalStr = GetTInDetails4PrintNew(Con, ht, "BillHeaderTotal")
 
             Stage = "2.1"
             ht = New Hashtable
@@ -126,38 +126,38 @@ Public Class ObvaRix : Implements ITIPrint
 
             ' The first table read from the header XML is renamed "Header". Its rows are the ones
             ' summed for assessable value and excise.
-            Dim ds_Reader As New StringReader(headerStr)
-            sDs = New DataSet
-            sDs.ReadXml(ds_Reader)
-            sDs.Tables(0).TableName = "Header"
-            Dim json_Reader1 As New StringReader(tiCopyDetails)
+            Dim headerReader As New StringReader(headerStr)
+            headerDs = New DataSet
+            headerDs.ReadXml(headerReader)
+            headerDs.Tables(0).TableName = "Header"
+            Dim copyDetailsReader As New StringReader(tiCopyDetails)
 
             ' The first table of the copy-detail XML becomes the product list that drives the
             ' grid.
-            ds = New DataSet
-            ds.ReadXml(json_Reader1)
-            ds.Tables(0).TableName = "Products"
+            productDs = New DataSet
+            productDs.ReadXml(copyDetailsReader)
+            productDs.Tables(0).TableName = "Products"
             Stage = "4"
 
             ' The header XML is parsed only when it contains <BillInfo>, and the BillHeader lookup
             ' below depends on that document.
             If headerStr.Contains("<BillInfo>") Then
-                xmlLS = New XmlDocument
-                xmlLS.LoadXml(headerStr)
+                headerDoc = New XmlDocument
+                headerDoc.LoadXml(headerStr)
             End If
 
-            Dim BillInfoBillHeadernode As XmlNode = xmlLS.DocumentElement.SelectSingleNode("//BillInfo/BillHeader")
+            Dim BillInfoBillHeadernode As XmlNode = headerDoc.DocumentElement.SelectSingleNode("//BillInfo/BillHeader")
 
 
             ' Same rule for the totals XML: the BillHeaderTotal lookup needs a <BillInfo>
             ' document. Any other text is raised as an error, as for the store below.
-            If retStr.Contains("<BillInfo>") Then
-                xmlStr = New XmlDocument
-                xmlStr.LoadXml(retStr)
+            If totalStr.Contains("<BillInfo>") Then
+                totalDoc = New XmlDocument
+                totalDoc.LoadXml(totalStr)
             Else
-                Throw New ApplicationException(retStr & "-ssp_GetTInDetails4PrintNew")
+                Throw New ApplicationException(totalStr & "-ssp_GetTInDetails4PrintNew")
             End If
-            Dim BillInfoBillHeaderTotalnode As XmlNode = xmlStr.DocumentElement.SelectSingleNode("//BillInfo/BillHeaderTotal")
+            Dim BillInfoBillHeaderTotalnode As XmlNode = totalDoc.DocumentElement.SelectSingleNode("//BillInfo/BillHeaderTotal")
 
             Stage = "5"
             ' The procedure returns either store XML or a message. Any text without <StoreDetails>
@@ -548,13 +548,13 @@ Public Class ObvaRix : Implements ITIPrint
 
             ' This sums AccessableValue over every row of the Header table. Each row must hold a
             ' number there, because a DBNull cannot be added.
-            For Each rwData In sDs.Tables(0).Rows
+            For Each rwData In headerDs.Tables(0).Rows
                 AccessableValue += rwData("AccessableValue")
             Next
 
             ' The excise amount printed below is this sum over the rows; an empty CenVAT adds
             ' nothing. The CenVAT attribute on the bill header only decides whether it is shown.
-            For Each rwData1 In sDs.Tables(0).Rows
+            For Each rwData1 In headerDs.Tables(0).Rows
                 If Not rwData1("CenVAT") = "" Then
                     vatTotal += rwData1("CenVAT")
                 End If
@@ -658,24 +658,24 @@ Public Class ObvaRix : Implements ITIPrint
 
             End With
             Dim HeaderRow As DataRow
-            Dim searchRow As DataRow
-            Dim DetilRow As DataRow
+            Dim blankRow As DataRow
+            Dim MRPRow As DataRow
             Dim slNo As Integer = 1
             ' Each product line either starts a new header/MRP row pair or adds to the pair
             ' already made for its code and style.
-            For Each rwData2 In ds.Tables(0).Rows
+            For Each rwData2 In productDs.Tables(0).Rows
                 Dim Quantity As Integer
-                Dim chaneldesc2 As String = rwData2("SizeDesc")
+                Dim sizeDesc As String = rwData2("SizeDesc")
                 ' Quantity is held as an Integer, so the column value is converted on assignment.
                 Quantity = rwData2("Quantity")
                 Dim mrp As Double = rwData2("MRP")
-                Size2 = ""
-                Size2_inner = ""
+                headerCell = ""
+                headerRightSlot = ""
                 ' Each size column holds either a plain number or a "left/right" pair. Some size
                 ' codes share one column, one code in each slot, and a matching pair on the MRP
                 ' row holds their MRPs.
-                ColVal2_inner = ""
-                Size4_inner = ""
+                mrpCell = ""
+                mrpRightSlot = ""
 
                 ' Products are grouped by alternate code plus style. Only header rows carry these
                 ' two values; MRP rows leave them null, so this filter can match only header rows.
@@ -690,242 +690,242 @@ Public Class ObvaRix : Implements ITIPrint
                     ' slot, and "M" as a plain number. The same pattern applies to Size3 (42/85
                     ' left; 32 and L right), Size4 (44/90 left; 34 and XL right) and Size5 (46/95
                     ' left; 36 and XXL right).
-                    If chaneldesc2 = "40" Or chaneldesc2 = "30" Or chaneldesc2 = "80" Or chaneldesc2 = "M" Or chaneldesc2 = "110" Then
+                    If sizeDesc = "40" Or sizeDesc = "30" Or sizeDesc = "80" Or sizeDesc = "M" Or sizeDesc = "110" Then
                         ' An empty cell reads as 0, which splits into one part, so the missing
                         ' slot is taken as "0".
-                        Size2 = IIf(Not dtTIDetail.Rows(searchIndex)("Size2") Is System.DBNull.Value, dtTIDetail.Rows(searchIndex)("Size2"), 0)
+                        headerCell = IIf(Not dtTIDetail.Rows(searchIndex)("Size2") Is System.DBNull.Value, dtTIDetail.Rows(searchIndex)("Size2"), 0)
 
-                        HeaderSize1 = Size2.Split("/")
+                        headerSlots = headerCell.Split("/")
 
-                        ColVal2_inner = IIf(Not dtTIDetail.Rows(searchIndex + 1)("Size2") Is System.DBNull.Value, dtTIDetail.Rows(searchIndex + 1)("Size2"), 0)
+                        mrpCell = IIf(Not dtTIDetail.Rows(searchIndex + 1)("Size2") Is System.DBNull.Value, dtTIDetail.Rows(searchIndex + 1)("Size2"), 0)
 
-                        HeaderSize2 = ColVal2_inner.Split("/")
+                        mrpSlots = mrpCell.Split("/")
 
-                        If HeaderSize1.Count = 1 Then
-                            Size2_inner = CStr(0)
+                        If headerSlots.Count = 1 Then
+                            headerRightSlot = CStr(0)
                         Else
-                            Size2_inner = HeaderSize1(1)
+                            headerRightSlot = headerSlots(1)
                         End If
-                        If HeaderSize2.Count = 1 Then
-                            Size4_inner = CStr(0)
+                        If mrpSlots.Count = 1 Then
+                            mrpRightSlot = CStr(0)
                         Else
-                            Size4_inner = HeaderSize2(1)
+                            mrpRightSlot = mrpSlots(1)
                         End If
 
-                        If chaneldesc2 = "80" Or chaneldesc2 = "40" Then
+                        If sizeDesc = "80" Or sizeDesc = "40" Then
 
                             ' This is a numeric comparison on the text. Either way, the previous
                             ' right slot is carried over behind a "/".
-                            If Size2_inner = 0 Then
-                                Size2_inner = "/0"
+                            If headerRightSlot = 0 Then
+                                headerRightSlot = "/0"
                             Else
-                                Size2_inner = "/" & Size2_inner
+                                headerRightSlot = "/" & headerRightSlot
                             End If
 
                             ' Adds to the left slot and keeps the right slot. For example, "3/2"
                             ' plus a quantity of 4 gives "7/2".
-                            dtTIDetail.Rows(searchIndex)("Size2") = CStr(CDbl(HeaderSize1(0)) + Quantity) & Size2_inner
+                            dtTIDetail.Rows(searchIndex)("Size2") = CStr(CDbl(headerSlots(0)) + Quantity) & headerRightSlot
 
-                            If Size4_inner = 0 Then
-                                Size4_inner = "/0"
+                            If mrpRightSlot = 0 Then
+                                mrpRightSlot = "/0"
                             Else
-                                Size4_inner = "/" & Size4_inner
+                                mrpRightSlot = "/" & mrpRightSlot
                             End If
 
                             ' The MRP row is not summed. Its left slot takes this line's MRP and
                             ' its right slot is kept, so the last line of a size decides the MRP
                             ' shown. For example, "499/599" with an MRP of 549 gives "549/599".
-                            dtTIDetail.Rows(searchIndex + 1)("Size2") = CStr(mrp) & Size4_inner
+                            dtTIDetail.Rows(searchIndex + 1)("Size2") = CStr(mrp) & mrpRightSlot
 
-                        ElseIf chaneldesc2 = "110" Or chaneldesc2 = "30" Then
-                            If HeaderSize1(0) = "" Then
-                                HeaderSize1(0) = "0/"
+                        ElseIf sizeDesc = "110" Or sizeDesc = "30" Then
+                            If headerSlots(0) = "" Then
+                                headerSlots(0) = "0/"
                             Else
-                                HeaderSize1(0) = HeaderSize1(0) & "/"
+                                headerSlots(0) = headerSlots(0) & "/"
                             End If
                             ' Here + binds tighter than &, so the right-slot count is summed
                             ' before it is joined. For example, "3/2" plus 4 gives "3/" & 6, which
                             ' is "3/6".
-                            dtTIDetail.Rows(searchIndex)("Size2") = CStr(HeaderSize1(0) & CDbl(Size2_inner) + Quantity)
+                            dtTIDetail.Rows(searchIndex)("Size2") = CStr(headerSlots(0) & CDbl(headerRightSlot) + Quantity)
 
-                            If HeaderSize2(0) = "" Then
-                                HeaderSize2(0) = "0/"
+                            If mrpSlots(0) = "" Then
+                                mrpSlots(0) = "0/"
                             Else
-                                HeaderSize2(0) = HeaderSize2(0) & "/"
+                                mrpSlots(0) = mrpSlots(0) & "/"
                             End If
 
                             ' Keeps the left MRP and replaces the right one with this line's MRP.
                             ' For example, "499/0" with 599 gives "499/599".
-                            dtTIDetail.Rows(searchIndex + 1)("Size2") = CStr(HeaderSize2(0) & CStr(mrp))
+                            dtTIDetail.Rows(searchIndex + 1)("Size2") = CStr(mrpSlots(0) & CStr(mrp))
 
                         Else
 
-                            dtTIDetail.Rows(searchIndex)("Size2") = CDbl(HeaderSize1(0)) + Quantity
+                            dtTIDetail.Rows(searchIndex)("Size2") = CDbl(headerSlots(0)) + Quantity
                             dtTIDetail.Rows(searchIndex + 1)("Size2") = CStr(mrp)
 
                         End If
 
-                    ElseIf chaneldesc2 = "42" Or chaneldesc2 = "32" Or chaneldesc2 = "85" Or chaneldesc2 = "L" Then
-                        Size2 = IIf(Not dtTIDetail.Rows(searchIndex)("Size3") Is System.DBNull.Value, dtTIDetail.Rows(searchIndex)("Size3"), 0)
+                    ElseIf sizeDesc = "42" Or sizeDesc = "32" Or sizeDesc = "85" Or sizeDesc = "L" Then
+                        headerCell = IIf(Not dtTIDetail.Rows(searchIndex)("Size3") Is System.DBNull.Value, dtTIDetail.Rows(searchIndex)("Size3"), 0)
 
-                        HeaderSize1 = Size2.Split("/")
+                        headerSlots = headerCell.Split("/")
 
-                        ColVal2_inner = IIf(Not dtTIDetail.Rows(searchIndex + 1)("Size3") Is System.DBNull.Value, dtTIDetail.Rows(searchIndex + 1)("Size3"), 0)
+                        mrpCell = IIf(Not dtTIDetail.Rows(searchIndex + 1)("Size3") Is System.DBNull.Value, dtTIDetail.Rows(searchIndex + 1)("Size3"), 0)
 
-                        HeaderSize2 = ColVal2_inner.Split("/")
+                        mrpSlots = mrpCell.Split("/")
 
-                        If HeaderSize1.Count = 1 Then
-                            Size2_inner = CStr(0)
+                        If headerSlots.Count = 1 Then
+                            headerRightSlot = CStr(0)
                         Else
-                            Size2_inner = HeaderSize1(1)
+                            headerRightSlot = headerSlots(1)
                         End If
 
-                        If HeaderSize2.Count = 1 Then
-                            Size4_inner = CStr(0)
+                        If mrpSlots.Count = 1 Then
+                            mrpRightSlot = CStr(0)
                         Else
-                            Size4_inner = HeaderSize2(1)
+                            mrpRightSlot = mrpSlots(1)
                         End If
 
-                        If chaneldesc2 = "42" Or chaneldesc2 = "85" Then
-                            If Size2_inner = 0 Then
-                                Size2_inner = "/0"
+                        If sizeDesc = "42" Or sizeDesc = "85" Then
+                            If headerRightSlot = 0 Then
+                                headerRightSlot = "/0"
                             Else
-                                Size2_inner = "/" & Size2_inner
+                                headerRightSlot = "/" & headerRightSlot
                             End If
 
-                            dtTIDetail.Rows(searchIndex)("Size3") = CStr(CDbl(HeaderSize1(0)) + Quantity) & Size2_inner
+                            dtTIDetail.Rows(searchIndex)("Size3") = CStr(CDbl(headerSlots(0)) + Quantity) & headerRightSlot
 
-                            If Size4_inner = 0 Then
-                                Size4_inner = "/0"
+                            If mrpRightSlot = 0 Then
+                                mrpRightSlot = "/0"
                             Else
-                                Size4_inner = "/" & Size4_inner
+                                mrpRightSlot = "/" & mrpRightSlot
                             End If
 
-                            dtTIDetail.Rows(searchIndex + 1)("Size3") = CStr(mrp) & Size4_inner
+                            dtTIDetail.Rows(searchIndex + 1)("Size3") = CStr(mrp) & mrpRightSlot
                         Else
-                            If HeaderSize1(0) = "" Then
-                                HeaderSize1(0) = "0/"
+                            If headerSlots(0) = "" Then
+                                headerSlots(0) = "0/"
                             Else
-                                HeaderSize1(0) = HeaderSize1(0) & "/"
+                                headerSlots(0) = headerSlots(0) & "/"
                             End If
 
-                            dtTIDetail.Rows(searchIndex)("Size3") = CStr(HeaderSize1(0) & CStr(CDbl(Size2_inner) + Quantity))
+                            dtTIDetail.Rows(searchIndex)("Size3") = CStr(headerSlots(0) & CStr(CDbl(headerRightSlot) + Quantity))
 
-                            If HeaderSize2(0) = "" Then
-                                HeaderSize2(0) = "0/"
+                            If mrpSlots(0) = "" Then
+                                mrpSlots(0) = "0/"
                             Else
-                                HeaderSize2(0) = HeaderSize2(0) & "/"
+                                mrpSlots(0) = mrpSlots(0) & "/"
                             End If
-                            dtTIDetail.Rows(searchIndex + 1)("Size3") = CStr(HeaderSize2(0) & CStr(mrp))
+                            dtTIDetail.Rows(searchIndex + 1)("Size3") = CStr(mrpSlots(0) & CStr(mrp))
                         End If
-                    ElseIf chaneldesc2 = "44" Or chaneldesc2 = "34" Or chaneldesc2 = "90" Or chaneldesc2 = "XL" Then
-                        Size2 = IIf(Not dtTIDetail.Rows(searchIndex)("Size4") Is System.DBNull.Value, dtTIDetail.Rows(searchIndex)("Size4"), 0)
-                        HeaderSize1 = Size2.Split("/")
+                    ElseIf sizeDesc = "44" Or sizeDesc = "34" Or sizeDesc = "90" Or sizeDesc = "XL" Then
+                        headerCell = IIf(Not dtTIDetail.Rows(searchIndex)("Size4") Is System.DBNull.Value, dtTIDetail.Rows(searchIndex)("Size4"), 0)
+                        headerSlots = headerCell.Split("/")
 
-                        ColVal2_inner = IIf(Not dtTIDetail.Rows(searchIndex + 1)("Size4") Is System.DBNull.Value, dtTIDetail.Rows(searchIndex + 1)("Size4"), 0)
+                        mrpCell = IIf(Not dtTIDetail.Rows(searchIndex + 1)("Size4") Is System.DBNull.Value, dtTIDetail.Rows(searchIndex + 1)("Size4"), 0)
 
-                        HeaderSize2 = ColVal2_inner.Split("/")
-                        If HeaderSize1.Count = 1 Then
-                            Size2_inner = CStr(0)
+                        mrpSlots = mrpCell.Split("/")
+                        If headerSlots.Count = 1 Then
+                            headerRightSlot = CStr(0)
                         Else
-                            Size2_inner = HeaderSize1(1)
-                        End If
-
-                        If HeaderSize2.Count = 1 Then
-                            Size4_inner = CStr(0)
-                        Else
-                            Size4_inner = HeaderSize2(1)
+                            headerRightSlot = headerSlots(1)
                         End If
 
-                        If chaneldesc2 = "44" Or chaneldesc2 = "90" Then
-
-                            If Size2_inner = 0 Then
-                                Size2_inner = "/0"
-                            Else
-                                Size2_inner = "/" & Size2_inner
-                            End If
-
-                            dtTIDetail.Rows(searchIndex)("Size4") = CStr(CDbl(HeaderSize1(0)) + Quantity) & Size2_inner
-
-                            If Size4_inner = 0 Then
-                                Size4_inner = "/0"
-                            Else
-                                Size4_inner = "/" & Size4_inner
-                            End If
-
-                            dtTIDetail.Rows(searchIndex + 1)("Size4") = CStr(mrp) & Size4_inner
-
+                        If mrpSlots.Count = 1 Then
+                            mrpRightSlot = CStr(0)
                         Else
-                            If HeaderSize1(0) = "" Then
-                                HeaderSize1(0) = "0/"
-                            Else
-                                HeaderSize1(0) = HeaderSize1(0) & "/"
-                            End If
-
-                            dtTIDetail.Rows(searchIndex)("Size4") = CStr(HeaderSize1(0) & CStr(CDbl(Size2_inner) + Quantity))
-
-                            If HeaderSize2(0) = "" Then
-                                HeaderSize2(0) = "0/"
-                            Else
-                                HeaderSize2(0) = HeaderSize2(0) & "/"
-                            End If
-                            dtTIDetail.Rows(searchIndex + 1)("Size4") = CStr(HeaderSize2(0) & CStr(mrp))
+                            mrpRightSlot = mrpSlots(1)
                         End If
 
-                    ElseIf chaneldesc2 = "46" Or chaneldesc2 = "36" Or chaneldesc2 = "95" Or chaneldesc2 = "XXL" Then
-                        Size2 = IIf(Not dtTIDetail.Rows(searchIndex)("Size5") Is System.DBNull.Value, dtTIDetail.Rows(searchIndex)("Size5"), 0)
-                        HeaderSize1 = Size2.Split("/")
+                        If sizeDesc = "44" Or sizeDesc = "90" Then
 
-                        ColVal2_inner = IIf(Not dtTIDetail.Rows(searchIndex + 1)("Size5") Is System.DBNull.Value, dtTIDetail.Rows(searchIndex + 1)("Size5"), 0)
+                            If headerRightSlot = 0 Then
+                                headerRightSlot = "/0"
+                            Else
+                                headerRightSlot = "/" & headerRightSlot
+                            End If
 
-                        HeaderSize2 = ColVal2_inner.Split("/")
-                        If HeaderSize1.Count = 1 Then
-                            Size2_inner = CStr(0)
+                            dtTIDetail.Rows(searchIndex)("Size4") = CStr(CDbl(headerSlots(0)) + Quantity) & headerRightSlot
+
+                            If mrpRightSlot = 0 Then
+                                mrpRightSlot = "/0"
+                            Else
+                                mrpRightSlot = "/" & mrpRightSlot
+                            End If
+
+                            dtTIDetail.Rows(searchIndex + 1)("Size4") = CStr(mrp) & mrpRightSlot
+
                         Else
-                            Size2_inner = HeaderSize1(1)
+                            If headerSlots(0) = "" Then
+                                headerSlots(0) = "0/"
+                            Else
+                                headerSlots(0) = headerSlots(0) & "/"
+                            End If
+
+                            dtTIDetail.Rows(searchIndex)("Size4") = CStr(headerSlots(0) & CStr(CDbl(headerRightSlot) + Quantity))
+
+                            If mrpSlots(0) = "" Then
+                                mrpSlots(0) = "0/"
+                            Else
+                                mrpSlots(0) = mrpSlots(0) & "/"
+                            End If
+                            dtTIDetail.Rows(searchIndex + 1)("Size4") = CStr(mrpSlots(0) & CStr(mrp))
                         End If
 
-                        If HeaderSize2.Count = 1 Then
-                            Size4_inner = CStr(0)
+                    ElseIf sizeDesc = "46" Or sizeDesc = "36" Or sizeDesc = "95" Or sizeDesc = "XXL" Then
+                        headerCell = IIf(Not dtTIDetail.Rows(searchIndex)("Size5") Is System.DBNull.Value, dtTIDetail.Rows(searchIndex)("Size5"), 0)
+                        headerSlots = headerCell.Split("/")
+
+                        mrpCell = IIf(Not dtTIDetail.Rows(searchIndex + 1)("Size5") Is System.DBNull.Value, dtTIDetail.Rows(searchIndex + 1)("Size5"), 0)
+
+                        mrpSlots = mrpCell.Split("/")
+                        If headerSlots.Count = 1 Then
+                            headerRightSlot = CStr(0)
                         Else
-                            Size4_inner = HeaderSize2(1)
+                            headerRightSlot = headerSlots(1)
                         End If
 
-                        If chaneldesc2 = "46" Or chaneldesc2 = "95" Then
-
-                            If Size2_inner = 0 Then
-                                Size2_inner = "/0"
-                            Else
-                                Size2_inner = "/" & Size2_inner
-                            End If
-
-                            dtTIDetail.Rows(searchIndex)("Size5") = CStr(CDbl(HeaderSize1(0)) + Quantity) & Size2_inner
-
-                            If Size4_inner = 0 Then
-                                Size4_inner = "/0"
-                            Else
-                                Size4_inner = "/" & Size4_inner
-                            End If
-
-                            dtTIDetail.Rows(searchIndex + 1)("Size5") = CStr(mrp) & Size4_inner
+                        If mrpSlots.Count = 1 Then
+                            mrpRightSlot = CStr(0)
                         Else
-                            If HeaderSize1(0) = "" Then
-                                HeaderSize1(0) = "0/"
-                            Else
-                                HeaderSize1(0) = HeaderSize1(0) & "/"
-                            End If
-
-                            dtTIDetail.Rows(searchIndex)("Size5") = CStr(HeaderSize1(0) & CStr(CDbl(Size2_inner) + Quantity))
-
-                            If HeaderSize2(0) = "" Then
-                                HeaderSize2(0) = "0/"
-                            Else
-                                HeaderSize2(0) = HeaderSize2(0) & "/"
-                            End If
-                            dtTIDetail.Rows(searchIndex + 1)("Size5") = CStr(HeaderSize2(0) & CStr(mrp))
+                            mrpRightSlot = mrpSlots(1)
                         End If
 
-                    ElseIf chaneldesc2 = "38" Or chaneldesc2 = "100" Then
+                        If sizeDesc = "46" Or sizeDesc = "95" Then
+
+                            If headerRightSlot = 0 Then
+                                headerRightSlot = "/0"
+                            Else
+                                headerRightSlot = "/" & headerRightSlot
+                            End If
+
+                            dtTIDetail.Rows(searchIndex)("Size5") = CStr(CDbl(headerSlots(0)) + Quantity) & headerRightSlot
+
+                            If mrpRightSlot = 0 Then
+                                mrpRightSlot = "/0"
+                            Else
+                                mrpRightSlot = "/" & mrpRightSlot
+                            End If
+
+                            dtTIDetail.Rows(searchIndex + 1)("Size5") = CStr(mrp) & mrpRightSlot
+                        Else
+                            If headerSlots(0) = "" Then
+                                headerSlots(0) = "0/"
+                            Else
+                                headerSlots(0) = headerSlots(0) & "/"
+                            End If
+
+                            dtTIDetail.Rows(searchIndex)("Size5") = CStr(headerSlots(0) & CStr(CDbl(headerRightSlot) + Quantity))
+
+                            If mrpSlots(0) = "" Then
+                                mrpSlots(0) = "0/"
+                            Else
+                                mrpSlots(0) = mrpSlots(0) & "/"
+                            End If
+                            dtTIDetail.Rows(searchIndex + 1)("Size5") = CStr(mrpSlots(0) & CStr(mrp))
+                        End If
+
+                    ElseIf sizeDesc = "38" Or sizeDesc = "100" Then
                         ' Size6 has no slots. The count is a plain running sum, and the MRP row
                         ' shows the latest MRP.
                         dtTIDetail.Rows(searchIndex)("Size6") = IIf(Not dtTIDetail.Rows(searchIndex)("Size6") Is System.DBNull.Value, dtTIDetail.Rows(searchIndex)("Size6"), 0) + Quantity
@@ -935,58 +935,58 @@ Public Class ObvaRix : Implements ITIPrint
                         ' Any code not listed above falls into Size1. There, "75" and "39" take
                         ' the left slot, "105" and "28" take the right slot, and anything else is
                         ' a plain number.
-                        Size2 = IIf(Not dtTIDetail.Rows(searchIndex)("Size1") Is System.DBNull.Value, dtTIDetail.Rows(searchIndex)("Size1"), 0)
+                        headerCell = IIf(Not dtTIDetail.Rows(searchIndex)("Size1") Is System.DBNull.Value, dtTIDetail.Rows(searchIndex)("Size1"), 0)
 
-                        HeaderSize1 = Size2.Split("/")
+                        headerSlots = headerCell.Split("/")
 
-                        ColVal2_inner = IIf(Not dtTIDetail.Rows(searchIndex + 1)("Size1") Is System.DBNull.Value, dtTIDetail.Rows(searchIndex + 1)("Size1"), 0)
+                        mrpCell = IIf(Not dtTIDetail.Rows(searchIndex + 1)("Size1") Is System.DBNull.Value, dtTIDetail.Rows(searchIndex + 1)("Size1"), 0)
 
-                        HeaderSize2 = ColVal2_inner.Split("/")
-                        If HeaderSize1.Count = 1 Then
-                            Size2_inner = CStr(0)
+                        mrpSlots = mrpCell.Split("/")
+                        If headerSlots.Count = 1 Then
+                            headerRightSlot = CStr(0)
                         Else
-                            Size2_inner = HeaderSize1(1)
+                            headerRightSlot = headerSlots(1)
                         End If
 
-                        If HeaderSize2.Count = 1 Then
-                            Size4_inner = CStr(0)
+                        If mrpSlots.Count = 1 Then
+                            mrpRightSlot = CStr(0)
                         Else
-                            Size4_inner = HeaderSize2(1)
+                            mrpRightSlot = mrpSlots(1)
                         End If
 
-                        If chaneldesc2 = "75" Or chaneldesc2 = "39" Then
+                        If sizeDesc = "75" Or sizeDesc = "39" Then
 
-                            If Size2_inner = 0 Then
-                                Size2_inner = "/0"
+                            If headerRightSlot = 0 Then
+                                headerRightSlot = "/0"
 
                             Else
-                                Size2_inner = "/" & Size2_inner
+                                headerRightSlot = "/" & headerRightSlot
                             End If
-                            dtTIDetail.Rows(searchIndex)("Size1") = CStr(CDbl(HeaderSize1(0)) + Quantity) & Size2_inner
-                            If Size4_inner = 0 Then
-                                Size4_inner = "/0"
+                            dtTIDetail.Rows(searchIndex)("Size1") = CStr(CDbl(headerSlots(0)) + Quantity) & headerRightSlot
+                            If mrpRightSlot = 0 Then
+                                mrpRightSlot = "/0"
                             Else
-                                Size4_inner = "/" & Size4_inner
+                                mrpRightSlot = "/" & mrpRightSlot
                             End If
-                            dtTIDetail.Rows(searchIndex + 1)("Size1") = CStr(mrp) & Size4_inner
+                            dtTIDetail.Rows(searchIndex + 1)("Size1") = CStr(mrp) & mrpRightSlot
 
-                        ElseIf chaneldesc2 = "105" Or chaneldesc2 = "28" Then
-                            If HeaderSize1(0) = "" Then
-                                HeaderSize1(0) = "0/"
+                        ElseIf sizeDesc = "105" Or sizeDesc = "28" Then
+                            If headerSlots(0) = "" Then
+                                headerSlots(0) = "0/"
                             Else
-                                HeaderSize1(0) = HeaderSize1(0) & "/"
+                                headerSlots(0) = headerSlots(0) & "/"
                             End If
-                            dtTIDetail.Rows(searchIndex)("Size1") = CStr(HeaderSize1(0) & CStr(CDbl(Size2_inner) + Quantity))
-                            If HeaderSize2(0) = "" Then
-                                HeaderSize2(0) = "0/"
+                            dtTIDetail.Rows(searchIndex)("Size1") = CStr(headerSlots(0) & CStr(CDbl(headerRightSlot) + Quantity))
+                            If mrpSlots(0) = "" Then
+                                mrpSlots(0) = "0/"
                             Else
-                                HeaderSize2(0) = HeaderSize2(0) & "/"
+                                mrpSlots(0) = mrpSlots(0) & "/"
                             End If
-                            dtTIDetail.Rows(searchIndex + 1)("Size1") = CStr(HeaderSize2(0) & CStr(mrp))
+                            dtTIDetail.Rows(searchIndex + 1)("Size1") = CStr(mrpSlots(0) & CStr(mrp))
 
                         Else
 
-                            dtTIDetail.Rows(searchIndex)("Size1") = CDbl(HeaderSize1(0)) + Quantity
+                            dtTIDetail.Rows(searchIndex)("Size1") = CDbl(headerSlots(0)) + Quantity
                             dtTIDetail.Rows(searchIndex + 1)("Size1") = CStr(mrp)
 
                         End If
@@ -1000,7 +1000,7 @@ Public Class ObvaRix : Implements ITIPrint
                 Else
 
                     HeaderRow = dtTIDetail.NewRow
-                    DetilRow = dtTIDetail.NewRow()
+                    MRPRow = dtTIDetail.NewRow()
                     ' The serial number goes only on header rows and counts product groups, not
                     ' lines.
                     HeaderRow("SlNo") = slNo.ToString()
@@ -1008,75 +1008,75 @@ Public Class ObvaRix : Implements ITIPrint
                     HeaderRow("ProductDescription") = rwData2("ProductDescription")
                     HeaderRow("AlternateProductCodes") = rwData2("AlternateProductCodes")
                     HeaderRow("Style") = rwData2("GarmentTypeDesc")
-                    If chaneldesc2 = "40" Or chaneldesc2 = "30" Or chaneldesc2 = "80" Or chaneldesc2 = "M" Or chaneldesc2 = "110" Then
-                        If chaneldesc2 = "80" Or chaneldesc2 = "40" Then
+                    If sizeDesc = "40" Or sizeDesc = "30" Or sizeDesc = "80" Or sizeDesc = "M" Or sizeDesc = "110" Then
+                        If sizeDesc = "80" Or sizeDesc = "40" Then
                             HeaderRow("Size2") = CStr(Quantity) & "/0"
-                            DetilRow("Size2") = CStr(mrp) & "/0"
-                        ElseIf chaneldesc2 = "110" Or chaneldesc2 = "30" Then
+                            MRPRow("Size2") = CStr(mrp) & "/0"
+                        ElseIf sizeDesc = "110" Or sizeDesc = "30" Then
                             HeaderRow("Size2") = "0/" & CStr(Quantity)
-                            DetilRow("Size2") = "0/" & CStr(mrp)
+                            MRPRow("Size2") = "0/" & CStr(mrp)
                         Else
                             ' "M" has no slot, so it starts as a plain count and is later summed
                             ' as a plain number.
                             HeaderRow("Size2") = CDbl(Quantity)
-                            DetilRow("Size2") = CStr(mrp)
+                            MRPRow("Size2") = CStr(mrp)
                         End If
-                    ElseIf chaneldesc2 = "42" Or chaneldesc2 = "32" Or chaneldesc2 = "85" Or chaneldesc2 = "L" Then
-                        If chaneldesc2 = "42" Or chaneldesc2 = "85" Then
+                    ElseIf sizeDesc = "42" Or sizeDesc = "32" Or sizeDesc = "85" Or sizeDesc = "L" Then
+                        If sizeDesc = "42" Or sizeDesc = "85" Then
                             HeaderRow("Size3") = CStr(Quantity) & "/0"
-                            DetilRow("Size3") = CStr(mrp) & "/0"
-                        ElseIf chaneldesc2 = "32" Or chaneldesc2 = "L" Then
+                            MRPRow("Size3") = CStr(mrp) & "/0"
+                        ElseIf sizeDesc = "32" Or sizeDesc = "L" Then
                             HeaderRow("Size3") = "0/" & CStr(Quantity)
-                            DetilRow("Size3") = "0/" & CStr(mrp)
+                            MRPRow("Size3") = "0/" & CStr(mrp)
                         End If
-                    ElseIf chaneldesc2 = "44" Or chaneldesc2 = "34" Or chaneldesc2 = "90" Or chaneldesc2 = "XL" Then
-                        If chaneldesc2 = "44" Or chaneldesc2 = "90" Then
+                    ElseIf sizeDesc = "44" Or sizeDesc = "34" Or sizeDesc = "90" Or sizeDesc = "XL" Then
+                        If sizeDesc = "44" Or sizeDesc = "90" Then
                             HeaderRow("Size4") = CStr(Quantity) & "/0"
                             ' New rows write only the slot for their size code; the other slot
                             ' starts at 0.
-                            DetilRow("Size4") = CStr(mrp) & "/0"
+                            MRPRow("Size4") = CStr(mrp) & "/0"
                         Else
                             HeaderRow("Size4") = "0/" & CStr(Quantity)
-                            DetilRow("Size4") = "0/" & CStr(mrp)
+                            MRPRow("Size4") = "0/" & CStr(mrp)
                         End If
 
-                    ElseIf chaneldesc2 = "46" Or chaneldesc2 = "36" Or chaneldesc2 = "95" Or chaneldesc2 = "XXL" Then
+                    ElseIf sizeDesc = "46" Or sizeDesc = "36" Or sizeDesc = "95" Or sizeDesc = "XXL" Then
 
-                        If chaneldesc2 = "46" Or chaneldesc2 = "95" Then
+                        If sizeDesc = "46" Or sizeDesc = "95" Then
                             HeaderRow("Size5") = CStr(Quantity) & "/0"
-                            DetilRow("Size5") = CStr(mrp) & "/0"
+                            MRPRow("Size5") = CStr(mrp) & "/0"
                         Else
                             HeaderRow("Size5") = "0/" & CStr(Quantity)
-                            DetilRow("Size5") = "0/" & CStr(mrp)
+                            MRPRow("Size5") = "0/" & CStr(mrp)
                         End If
 
-                    ElseIf chaneldesc2 = "38" Or chaneldesc2 = "100" Then
+                    ElseIf sizeDesc = "38" Or sizeDesc = "100" Then
 
                         ' A DataRow column name lookup is case-insensitive when only one column
                         ' matches, so "size6" and "size1" address Size6 and Size1.
                         HeaderRow("size6") = Quantity
 
-                        DetilRow("Size6") = CStr(mrp)
+                        MRPRow("Size6") = CStr(mrp)
 
-                    ElseIf chaneldesc2 = "75" Or chaneldesc2 = "39" Then
+                    ElseIf sizeDesc = "75" Or sizeDesc = "39" Then
 
                         HeaderRow("size1") = CStr(Quantity) & "/0"
-                        DetilRow("Size1") = CStr(mrp) & "/0"
+                        MRPRow("Size1") = CStr(mrp) & "/0"
 
-                    ElseIf chaneldesc2 = "105" Or chaneldesc2 = "28" Then
+                    ElseIf sizeDesc = "105" Or sizeDesc = "28" Then
 
                         HeaderRow("size1") = "0/" & CStr(Quantity)
-                        DetilRow("Size1") = "0/" & CStr(mrp)
+                        MRPRow("Size1") = "0/" & CStr(mrp)
                     Else
                         HeaderRow("size1") = Quantity
-                        DetilRow("Size1") = CStr(mrp)
+                        MRPRow("Size1") = CStr(mrp)
                     End If
                     HeaderRow("TotalQuantity") = Quantity
                     ' The MRP row starts the amount at MRP times quantity. For example, 3 at 499
                     ' gives 1497.
-                    DetilRow("TotalAmount") = Format(mrp * Quantity, PriceFormatFnc)
+                    MRPRow("TotalAmount") = Format(mrp * Quantity, PriceFormatFnc)
                     dtTIDetail.Rows.Add(HeaderRow)
-                    dtTIDetail.Rows.Add(DetilRow)
+                    dtTIDetail.Rows.Add(MRPRow)
                     slNo += 1
                 End If
             Next
@@ -1084,9 +1084,9 @@ Public Class ObvaRix : Implements ITIPrint
             ' Blank rows are added from the current row count up to index 10, which gives the grid
             ' at least 11 rows. With 11 or more rows, none are added.
             If dtTIDetail.Rows.Count < 20 Then
-                For Innr4 = dtTIDetail.Rows.Count To 10
-                    searchRow = dtTIDetail.NewRow()
-                    dtTIDetail.Rows.Add(searchRow)
+                For rowIndex = dtTIDetail.Rows.Count To 10
+                    blankRow = dtTIDetail.NewRow()
+                    dtTIDetail.Rows.Add(blankRow)
                 Next
             End If
 
