@@ -22,7 +22,6 @@ Public Class ObvaRix : Implements ITIPrint
     Dim Print_Type As String
     Dim Print_FromStoreCode As Integer
     Dim Con As DbConnection
-    Dim ParamTable As Hashtable
 
     ''' <summary>
     ''' Reads the bill header, bill totals and product lines, lays out both store addresses and the
@@ -44,13 +43,8 @@ Public Class ObvaRix : Implements ITIPrint
 
         Dim city As String
         Dim strBuider As New StringBuilder
-        Dim distribstrBuider As New StringBuilder
-        Dim distribstrBuider1 As New StringBuilder
-        Dim tinstrBuider As New StringBuilder
-        Dim CSTNumberstrBuider As New StringBuilder
 
         Dim custDetails As New StringBuilder
-        Dim custDetails1 As New StringBuilder
         Dim storeData As String
         Dim xmlstoreDoc As XmlDocument
         Dim StoreNode As XmlNode
@@ -582,7 +576,7 @@ Public Class ObvaRix : Implements ITIPrint
 
             If Not BillInfoBillHeadernode.Attributes.GetNamedItem("CenVAT") Is Nothing Then
                 If Not BillInfoBillHeadernode.Attributes("CenVAT").Value = "" Then
-                    rTIPrint.CellEDutyAmt.Text = Format(CDbl(vatTotal), PriceFormatFnc)
+                    rTIPrint.CellEDutyAmt.Text = Format(vatTotal, PriceFormatFnc)
                 End If
 
             End If
@@ -590,13 +584,13 @@ Public Class ObvaRix : Implements ITIPrint
             ' Subtotal 2 adds the summed excise to subtotal 1 only when the header carries a
             ' non-empty CenVAT; otherwise it is subtotal 1. For example, 8500 + 1020 = 9520.
             If Not BillInfoBillHeadernode.Attributes("CenVAT")?.Value = "" Then
-                rTIPrint.CellSubTotal2.Text = Format(CDbl(ProductTotalValue + vatTotal), PriceFormatFnc)
-                NetAmount = Format(CDbl(ProductTotalValue + vatTotal), PriceFormatFnc)
+                rTIPrint.CellSubTotal2.Text = Format(ProductTotalValue + vatTotal, PriceFormatFnc)
+                NetAmount = Format(ProductTotalValue + vatTotal, PriceFormatFnc)
 
             Else
 
-                rTIPrint.CellSubTotal2.Text = Format(CDbl(ProductTotalValue), PriceFormatFnc)
-                NetAmount = Format(CDbl(ProductTotalValue), PriceFormatFnc)
+                rTIPrint.CellSubTotal2.Text = Format(ProductTotalValue, PriceFormatFnc)
+                NetAmount = Format(ProductTotalValue, PriceFormatFnc)
 
             End If
 
@@ -616,7 +610,7 @@ Public Class ObvaRix : Implements ITIPrint
 
             End If
             ' Subtotal 3 is subtotal 2 plus the TNVAT/CST amount. For example, 9520 + 476 = 9996.
-            rTIPrint.CellSubTotal3.Text = Format(CDbl(NetAmount + TNVatAmount), PriceFormatFnc)
+            rTIPrint.CellSubTotal3.Text = Format(NetAmount + TNVatAmount, PriceFormatFnc)
 
             ' CType on the text rounds GrandTotal to the nearest whole number, with halves going
             ' to the even number. The round-off is that whole number minus GrandTotal. For
@@ -702,12 +696,12 @@ Public Class ObvaRix : Implements ITIPrint
                         mrpSlots = mrpCell.Split("/")
 
                         If headerSlots.Count = 1 Then
-                            headerRightSlot = CStr(0)
+                            headerRightSlot = "0"
                         Else
                             headerRightSlot = headerSlots(1)
                         End If
                         If mrpSlots.Count = 1 Then
-                            mrpRightSlot = CStr(0)
+                            mrpRightSlot = "0"
                         Else
                             mrpRightSlot = mrpSlots(1)
                         End If
@@ -746,7 +740,7 @@ Public Class ObvaRix : Implements ITIPrint
                             ' Here + binds tighter than &, so the right-slot count is summed
                             ' before it is joined. For example, "3/2" plus 4 gives "3/" & 6, which
                             ' is "3/6".
-                            dtTIDetail.Rows(searchIndex)("Size2") = CStr(headerSlots(0) & CDbl(headerRightSlot) + Quantity)
+                            dtTIDetail.Rows(searchIndex)("Size2") = headerSlots(0) & CDbl(headerRightSlot) + Quantity
 
                             If mrpSlots(0) = "" Then
                                 mrpSlots(0) = "0/"
@@ -756,7 +750,7 @@ Public Class ObvaRix : Implements ITIPrint
 
                             ' Keeps the left MRP and replaces the right one with this line's MRP.
                             ' For example, "499/0" with 599 gives "499/599".
-                            dtTIDetail.Rows(searchIndex + 1)("Size2") = CStr(mrpSlots(0) & CStr(mrp))
+                            dtTIDetail.Rows(searchIndex + 1)("Size2") = mrpSlots(0) & CStr(mrp)
 
                         Else
 
@@ -775,13 +769,13 @@ Public Class ObvaRix : Implements ITIPrint
                         mrpSlots = mrpCell.Split("/")
 
                         If headerSlots.Count = 1 Then
-                            headerRightSlot = CStr(0)
+                            headerRightSlot = "0"
                         Else
                             headerRightSlot = headerSlots(1)
                         End If
 
                         If mrpSlots.Count = 1 Then
-                            mrpRightSlot = CStr(0)
+                            mrpRightSlot = "0"
                         Else
                             mrpRightSlot = mrpSlots(1)
                         End If
@@ -809,14 +803,14 @@ Public Class ObvaRix : Implements ITIPrint
                                 headerSlots(0) = headerSlots(0) & "/"
                             End If
 
-                            dtTIDetail.Rows(searchIndex)("Size3") = CStr(headerSlots(0) & CStr(CDbl(headerRightSlot) + Quantity))
+                            dtTIDetail.Rows(searchIndex)("Size3") = headerSlots(0) & CStr(CDbl(headerRightSlot) + Quantity)
 
                             If mrpSlots(0) = "" Then
                                 mrpSlots(0) = "0/"
                             Else
                                 mrpSlots(0) = mrpSlots(0) & "/"
                             End If
-                            dtTIDetail.Rows(searchIndex + 1)("Size3") = CStr(mrpSlots(0) & CStr(mrp))
+                            dtTIDetail.Rows(searchIndex + 1)("Size3") = mrpSlots(0) & CStr(mrp)
                         End If
                     ElseIf sizeDesc = "44" Or sizeDesc = "34" Or sizeDesc = "90" Or sizeDesc = "XL" Then
                         headerCell = IIf(Not dtTIDetail.Rows(searchIndex)("Size4") Is System.DBNull.Value, dtTIDetail.Rows(searchIndex)("Size4"), 0)
@@ -826,13 +820,13 @@ Public Class ObvaRix : Implements ITIPrint
 
                         mrpSlots = mrpCell.Split("/")
                         If headerSlots.Count = 1 Then
-                            headerRightSlot = CStr(0)
+                            headerRightSlot = "0"
                         Else
                             headerRightSlot = headerSlots(1)
                         End If
 
                         If mrpSlots.Count = 1 Then
-                            mrpRightSlot = CStr(0)
+                            mrpRightSlot = "0"
                         Else
                             mrpRightSlot = mrpSlots(1)
                         End If
@@ -862,14 +856,14 @@ Public Class ObvaRix : Implements ITIPrint
                                 headerSlots(0) = headerSlots(0) & "/"
                             End If
 
-                            dtTIDetail.Rows(searchIndex)("Size4") = CStr(headerSlots(0) & CStr(CDbl(headerRightSlot) + Quantity))
+                            dtTIDetail.Rows(searchIndex)("Size4") = headerSlots(0) & CStr(CDbl(headerRightSlot) + Quantity)
 
                             If mrpSlots(0) = "" Then
                                 mrpSlots(0) = "0/"
                             Else
                                 mrpSlots(0) = mrpSlots(0) & "/"
                             End If
-                            dtTIDetail.Rows(searchIndex + 1)("Size4") = CStr(mrpSlots(0) & CStr(mrp))
+                            dtTIDetail.Rows(searchIndex + 1)("Size4") = mrpSlots(0) & CStr(mrp)
                         End If
 
                     ElseIf sizeDesc = "46" Or sizeDesc = "36" Or sizeDesc = "95" Or sizeDesc = "XXL" Then
@@ -880,13 +874,13 @@ Public Class ObvaRix : Implements ITIPrint
 
                         mrpSlots = mrpCell.Split("/")
                         If headerSlots.Count = 1 Then
-                            headerRightSlot = CStr(0)
+                            headerRightSlot = "0"
                         Else
                             headerRightSlot = headerSlots(1)
                         End If
 
                         If mrpSlots.Count = 1 Then
-                            mrpRightSlot = CStr(0)
+                            mrpRightSlot = "0"
                         Else
                             mrpRightSlot = mrpSlots(1)
                         End If
@@ -915,14 +909,14 @@ Public Class ObvaRix : Implements ITIPrint
                                 headerSlots(0) = headerSlots(0) & "/"
                             End If
 
-                            dtTIDetail.Rows(searchIndex)("Size5") = CStr(headerSlots(0) & CStr(CDbl(headerRightSlot) + Quantity))
+                            dtTIDetail.Rows(searchIndex)("Size5") = headerSlots(0) & CStr(CDbl(headerRightSlot) + Quantity)
 
                             If mrpSlots(0) = "" Then
                                 mrpSlots(0) = "0/"
                             Else
                                 mrpSlots(0) = mrpSlots(0) & "/"
                             End If
-                            dtTIDetail.Rows(searchIndex + 1)("Size5") = CStr(mrpSlots(0) & CStr(mrp))
+                            dtTIDetail.Rows(searchIndex + 1)("Size5") = mrpSlots(0) & CStr(mrp)
                         End If
 
                     ElseIf sizeDesc = "38" Or sizeDesc = "100" Then
@@ -943,13 +937,13 @@ Public Class ObvaRix : Implements ITIPrint
 
                         mrpSlots = mrpCell.Split("/")
                         If headerSlots.Count = 1 Then
-                            headerRightSlot = CStr(0)
+                            headerRightSlot = "0"
                         Else
                             headerRightSlot = headerSlots(1)
                         End If
 
                         If mrpSlots.Count = 1 Then
-                            mrpRightSlot = CStr(0)
+                            mrpRightSlot = "0"
                         Else
                             mrpRightSlot = mrpSlots(1)
                         End If
@@ -976,13 +970,13 @@ Public Class ObvaRix : Implements ITIPrint
                             Else
                                 headerSlots(0) = headerSlots(0) & "/"
                             End If
-                            dtTIDetail.Rows(searchIndex)("Size1") = CStr(headerSlots(0) & CStr(CDbl(headerRightSlot) + Quantity))
+                            dtTIDetail.Rows(searchIndex)("Size1") = headerSlots(0) & CStr(CDbl(headerRightSlot) + Quantity)
                             If mrpSlots(0) = "" Then
                                 mrpSlots(0) = "0/"
                             Else
                                 mrpSlots(0) = mrpSlots(0) & "/"
                             End If
-                            dtTIDetail.Rows(searchIndex + 1)("Size1") = CStr(mrpSlots(0) & CStr(mrp))
+                            dtTIDetail.Rows(searchIndex + 1)("Size1") = mrpSlots(0) & CStr(mrp)
 
                         Else
 

@@ -4,7 +4,6 @@ Partial Public Class ShowTIPrintNew
     Private Itip As Fennoren.Shopaid.Interfaces.ITIPrint
     Private ErrChk As String = ""
     Private Con As System.Data.Common.DbConnection
-    Private AllowUserToExport As Integer = 0
 
     Protected Sub Page_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         If Not IsPostBack Then
@@ -43,7 +42,7 @@ Partial Public Class ShowTIPrintNew
             ErrChk = "4"
         End If
         Try
-            Con = CType(Fennoren.Web.Help.Helper.GetConnection(), System.Data.Common.DbConnection)
+            Con = Fennoren.Web.Help.Helper.GetConnection()
             If Con.State <> ConnectionState.Open Then
                 Con.Open()
             End If
